@@ -200,6 +200,7 @@ Partial Class Form4
         Me.Controls.Add(Me.toolStrip1)
         Me.Controls.Add(Me.listView2)
         Me.Controls.Add(Me.toolStrip2)
+        Me.Controls.Add(Me.splitter1)
         Me.Controls.Add(Me.toolStrip3)
         Me.Controls.Add(Me.radioButton1)
         Me.Controls.Add(Me.toolStrip4)
@@ -207,7 +208,9 @@ Partial Class Form4
         Me.Controls.Add(Me.listBox1)
         Me.Controls.Add(Me.groupBox1)
         Me.groupBox1.ResumeLayout(False)
+        Me.Controls.Add(Me.domainUpDown1)
         Me.Controls.Add(Me.hScrollBar1)
+        Me.Controls.Add(Me.domainUpDown2)
         Me.Controls.Add(Me.comboBox1)
         Me.Controls.Add(Me.richTextBox1)
         Me.Name = "Form4"
